@@ -1,0 +1,23 @@
+Public Class StartTests
+    <Fact>
+    Public Sub StartsInTheSavedMode()
+        Program.Settings.default_mode = 2
+        Using app As New Program()
+            app.Ui(Sub()
+                       Assert.Equal(2, app.Form1.all_or_choice)
+                       Assert.True(app.Form1.矩形範囲モードToolStripMenuItem.Checked)
+                       Assert.False(app.Form1.画面全体モードToolStripMenuItem.Checked)
+                       Assert.Equal("モード: 矩形範囲", app.Form1.ToolStripLabel1.Text)
+                       Assert.Equal("モード: 矩形範囲", app.Form1.Context_modeLabel.Text)
+                   End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub StartsAgainAfterClosing()
+        Program.Settings.default_mode = 1
+        Using app As New Program()
+            app.Ui(Sub() Assert.Equal(1, app.Form1.all_or_choice))
+        End Using
+    End Sub
+End Class
