@@ -66,15 +66,38 @@ Public Class Program
         Ui(Sub() Application.DoEvents())
     End Sub
 
-    ''' <summary>Waits until a form of the given type is open and returns it.</summary>
-    Public Function WaitForForm(Of T As Form)() As T
+    ''' <summary>Waits until a visible form of the given type that fits is open and returns it.</summary>
+    Public Function WaitForForm(Of T As Form)(Optional ByVal fits As Func(Of T, Boolean) = Nothing) As T
         For n = 1 To 100
-            Dim found = Ui(Function() Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible))
+            Dim found = Ui(Function() Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible AndAlso (fits Is Nothing OrElse fits(f))))
             If found IsNot Nothing Then Return found
             Thread.Sleep(100)
         Next
         Throw New TimeoutException(GetType(T).Name & " did not open")
     End Function
+
+    ''' <summary>Raises the form's KeyDown as a key press on it does.</summary>
+    Public Shared Sub PressKey(ByVal form As Form, ByVal key As Keys)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(form, New Object() {New KeyEventArgs(key)})
+    End Sub
+
+''' <summary>
+    ''' Answers the open save dialog with a path and the 1-based index of a filter, or cancels it
+    ''' when path is Nothing.
+    ''' </summary>
+    Public Sub AnswerSaveDialog(ByVal path As String, Optional ByVal filterIndex As Integer = 1)
+        Dim dialog = WaitForForm(Of Form)(Function(f) TypeOf f.AcceptButton Is Button AndAlso f.Controls.OfType(Of ComboBox)().Any())
+        Ui(Sub()
+               If path Is Nothing Then
+                   CType(dialog.CancelButton, Button).PerformClick()
+                   Return
+               End If
+               Dim combos = dialog.Controls.OfType(Of ComboBox)().Where(Function(c) c.GetType() Is GetType(ComboBox))
+               combos.First(Function(c) c.Items.Count = 4).SelectedIndex = filterIndex - 1
+               combos.First(Function(c) c.Items.Count <> 4).Text = path
+               CType(dialog.AcceptButton, Button).PerformClick()
+           End Sub)
+    End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         If Not ended.IsSet Then Form1.BeginInvoke(New Action(AddressOf Form1.Close))

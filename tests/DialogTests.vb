@@ -1,0 +1,56 @@
+Public Class DialogTests
+    <Fact>
+    Public Sub SettingsDialogWritesOnOkAndKeepsOnCancel()
+        Program.Settings.Reset()
+        Using app As New Program()
+            Try
+                app.Ui(Sub() app.Form1.BeginInvoke(New Action(AddressOf app.Form1.設定SToolStripMenuItem.PerformClick)))
+                Dim dialog = app.WaitForForm(Of Global.mss1.setting)()
+                app.Ui(Sub()
+                           Assert.Equal(5D, dialog.秒数NumericUpDown.Value)
+                           Assert.Equal("[標準]", dialog.スキンComboBox.SelectedItem)
+                           Assert.Equal(Color.Red, dialog.色Button.BackColor)
+                           dialog.秒数NumericUpDown.Value = 7
+                           dialog.スキンComboBox.SelectedItem = "モノクロ"
+                           dialog.色Button.BackColor = Color.Blue
+                           dialog.太さNumericUpDown.Value = 4
+                           dialog.通知アイコンCheckBox.Checked = True
+                           dialog.OK_Button.PerformClick()
+                       End Sub)
+                app.Wait(300)
+                Assert.Equal("7", Program.Settings.セルフタイマー秒数)
+                Assert.Equal("7", Program.Settings.i)
+                Assert.Equal("モノクロ", Program.Settings.use_skin)
+                Assert.Equal(Color.Blue, Program.Settings.矩形線_color)
+                Assert.Equal(4, Program.Settings.矩形線_pixel)
+                Assert.True(Program.Settings.通知アイコン)
+
+                app.Ui(Sub() app.Form1.BeginInvoke(New Action(AddressOf app.Form1.設定SToolStripMenuItem.PerformClick)))
+                dialog = app.WaitForForm(Of Global.mss1.setting)()
+                app.Ui(Sub()
+                           Assert.Equal(7D, dialog.秒数NumericUpDown.Value)
+                           dialog.秒数NumericUpDown.Value = 9
+                           dialog.通知アイコンCheckBox.Checked = False
+                           dialog.Cancel_Button.PerformClick()
+                       End Sub)
+                app.Wait(300)
+                Assert.Equal("7", Program.Settings.セルフタイマー秒数)
+                Assert.True(Program.Settings.通知アイコン)
+            Finally
+                Program.Settings.Reset()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AboutBoxShowsTheVersion()
+        Using app As New Program()
+            app.Ui(Sub() app.Form1.BeginInvoke(New Action(AddressOf app.Form1.バージョン情報ToolStripMenuItem1.PerformClick)))
+            Dim about = app.WaitForForm(Of Global.mss1.AboutBox1)()
+            app.Ui(Sub()
+                       Assert.Contains(GetType(Global.mss1.Form1).Assembly.GetName().Version.ToString(), about.LabelVersion.Text)
+                       about.OKButton.PerformClick()
+                   End Sub)
+        End Using
+    End Sub
+End Class
