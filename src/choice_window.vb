@@ -16,6 +16,7 @@ Public Class choice_window
 
     Private Sub PictureBox1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseMove
         If e.Button = Windows.Forms.MouseButtons.Left Then
+            ePos = e
             Dim grp As Drawing.Graphics = Me.PictureBox1.CreateGraphics()
             Dim pen As New Drawing.Pen(My.Settings.矩形線_color, CType(My.Settings.矩形線_pixel, Single))
             pen.DashStyle = System.Drawing.Drawing2D.DashStyle.Dash
@@ -40,10 +41,8 @@ Public Class choice_window
                 temp_y = ePos.Y - sPos.Y
             End If
 
+            ' Enter crops with these temp values, which follow the pointer.
             grp.DrawRectangle(pen, temp_sx, temp_sy, temp_x, temp_y)
-            ' ePos is updated only after drawing, so the rectangle and the temp values trail
-            ' the pointer by one move event. Enter crops with these temp values.
-            ePos = e
             grp.Dispose()
         End If
     End Sub
@@ -58,7 +57,9 @@ Public Class choice_window
     End Sub
 
     Private Sub choice_window_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
-        If e.KeyData = Keys.Enter Then
+        ' KeyCode, not KeyData: under Mono, Ctrl of the Ctrl+Space that started the capture can still
+        ' count as held, since its release reached no window of the program.
+        If e.KeyCode = Keys.Enter Then
             ' Pressing Enter before any drag leaves sPos as Nothing, which shows the message
             ' instead.
             If sPos IsNot Nothing AndAlso ePos IsNot Nothing AndAlso (Math.Abs(ePos.X - sPos.X) >= 3 And Math.Abs(ePos.Y - sPos.Y) >= 3) Then '範囲が±3未満に狭かったら、取り消し
@@ -104,10 +105,11 @@ Public Class choice_window
                 Form1.ヘルプHToolStripMenuItem1.Enabled = True
                 Form1.WindowState = FormWindowState.Normal
                 Me.Close()
+                Me.Dispose()
             Else
                 MessageBox.Show(("指定する範囲はX,Y共に3px以上にしてください"))
             End If
-        ElseIf e.KeyData = Keys.Escape Then
+        ElseIf e.KeyCode = Keys.Escape Then
             Form1.撮影開始Item.Enabled = True
             Form1.ToolStripButton1.Enabled = True
             Form1.設定SToolStripMenuItem.Enabled = True

@@ -33,7 +33,7 @@ Public Class CaptureTests
             app.Wait(1300)
             app.Ui(Sub()
                        Assert.NotEqual(app.Form1.def_title, app.Form1.Text)
-                       Program.PressKey(app.Form1, Keys.Escape)
+                       Program.Raise(app.Form1, "OnKeyDown", New KeyEventArgs(Keys.Escape))
                        Assert.False(app.Form1.Timer1.Enabled)
                        Assert.Equal(Program.Settings.セルフタイマー秒数, Program.Settings.i)
                        Assert.Equal(app.Form1.def_title, app.Form1.Text)

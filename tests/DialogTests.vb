@@ -4,7 +4,7 @@ Public Class DialogTests
         Program.Settings.Reset()
         Using app As New Program()
             Try
-                app.Ui(Sub() app.Form1.BeginInvoke(New Action(AddressOf app.Form1.設定SToolStripMenuItem.PerformClick)))
+                app.Post(AddressOf app.Form1.設定SToolStripMenuItem.PerformClick)
                 Dim dialog = app.WaitForForm(Of Global.mss1.setting)()
                 app.Ui(Sub()
                            Assert.Equal(5D, dialog.秒数NumericUpDown.Value)
@@ -25,7 +25,7 @@ Public Class DialogTests
                 Assert.Equal(4, Program.Settings.矩形線_pixel)
                 Assert.True(Program.Settings.通知アイコン)
 
-                app.Ui(Sub() app.Form1.BeginInvoke(New Action(AddressOf app.Form1.設定SToolStripMenuItem.PerformClick)))
+                app.Post(AddressOf app.Form1.設定SToolStripMenuItem.PerformClick)
                 dialog = app.WaitForForm(Of Global.mss1.setting)()
                 app.Ui(Sub()
                            Assert.Equal(7D, dialog.秒数NumericUpDown.Value)
@@ -45,7 +45,7 @@ Public Class DialogTests
     <Fact>
     Public Sub AboutBoxShowsTheVersion()
         Using app As New Program()
-            app.Ui(Sub() app.Form1.BeginInvoke(New Action(AddressOf app.Form1.バージョン情報ToolStripMenuItem1.PerformClick)))
+            app.Post(AddressOf app.Form1.バージョン情報ToolStripMenuItem1.PerformClick)
             Dim about = app.WaitForForm(Of Global.mss1.AboutBox1)()
             app.Ui(Sub()
                        Assert.Contains(GetType(Global.mss1.Form1).Assembly.GetName().Version.ToString(), about.LabelVersion.Text)

@@ -56,6 +56,11 @@ Public Class Program
         Form1.Invoke(action)
     End Sub
 
+    ''' <summary>Queues the action on the program's thread, for one that opens a modal window.</summary>
+    Public Sub Post(ByVal action As Action)
+        Form1.BeginInvoke(action)
+    End Sub
+
     Public Function Ui(Of T)(ByVal func As Func(Of T)) As T
         Return CType(Form1.Invoke(func), T)
     End Function
@@ -76,12 +81,12 @@ Public Class Program
         Throw New TimeoutException(GetType(T).Name & " did not open")
     End Function
 
-    ''' <summary>Raises the form's KeyDown as a key press on it does.</summary>
-    Public Shared Sub PressKey(ByVal form As Form, ByVal key As Keys)
-        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(form, New Object() {New KeyEventArgs(key)})
+    ''' <summary>Raises a control's event through its protected On method, as input to it does.</summary>
+    Public Shared Sub Raise(ByVal control As Control, ByVal method As String, ByVal e As EventArgs)
+        GetType(Control).GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(control, New Object() {e})
     End Sub
 
-''' <summary>
+    ''' <summary>
     ''' Answers the open save dialog with a path and the 1-based index of a filter, or cancels it
     ''' when path is Nothing.
     ''' </summary>
@@ -100,7 +105,7 @@ Public Class Program
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        If Not ended.IsSet Then Form1.BeginInvoke(New Action(AddressOf Form1.Close))
+        If Not ended.IsSet Then Post(AddressOf Form1.Close)
         If Not ended.Wait(20000) Then Throw New TimeoutException("the program did not end")
     End Sub
 End Class

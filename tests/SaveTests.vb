@@ -11,7 +11,7 @@ Public Class SaveTests
                    End Sub)
             For Each choice In {New With {.Index = 1, .Name = "shot.png", .Kind = ImageFormat.Png},
                                 New With {.Index = 2, .Name = "shot.jpg", .Kind = ImageFormat.Jpeg}}
-                app.Ui(Sub() app.Form1.BeginInvoke(New Action(AddressOf app.Form1.名前を付けて保存)))
+                app.Post(AddressOf app.Form1.名前を付けて保存)
                 app.AnswerSaveDialog(IO.Path.Combine(folder, choice.Name), choice.Index)
                 app.Wait(300)
                 Using saved As New Bitmap(IO.Path.Combine(folder, choice.Name))
