@@ -136,6 +136,9 @@ Screen.PrimaryScreen.Bounds.Height)
         ' Puts the counter back to the configured start so that a countdown cut short by closing
         ' does not leave a partial value in the saved setting i.
         My.Settings.i = My.Settings.セルフタイマー秒数
+        ' Mono leaves the form undisposed at exit, and a tray icon still shown is then removed by
+        ' its finalizer after the display connection is gone, which hangs or crashes the exit.
+        通知アイコン.Dispose()
     End Sub
 
     'スクリーンショット撮る用タイマー
@@ -190,7 +193,7 @@ Screen.PrimaryScreen.Bounds.Height)
         choice_window.ShowDialog()
     End Sub
 
-    Private Sub 撮影開始_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 撮影開始Item.Click
+    Private Sub 撮影開始_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 撮影開始Item.Click, 撮影開始ToolStripMenuItem.Click
         If all_or_choice = 1 Then
             全体撮影()
         Else

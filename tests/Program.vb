@@ -81,9 +81,9 @@ Public Class Program
         Throw New TimeoutException(GetType(T).Name & " did not open")
     End Function
 
-    ''' <summary>Raises a control's event through its protected On method, as input to it does.</summary>
-    Public Shared Sub Raise(ByVal control As Control, ByVal method As String, ByVal e As EventArgs)
-        GetType(Control).GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(control, New Object() {e})
+    ''' <summary>Raises a control's or component's event through its non-public On method, as input to it does.</summary>
+    Public Shared Sub Raise(ByVal target As Object, ByVal method As String, ByVal e As EventArgs)
+        target.GetType().GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(target, New Object() {e})
     End Sub
 
     ''' <summary>
@@ -104,8 +104,13 @@ Public Class Program
            End Sub)
     End Sub
 
+    ''' <summary>Waits for My.Application.Run to return, and tells whether it did.</summary>
+    Public Function WaitForEnd() As Boolean
+        Return ended.Wait(20000)
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         If Not ended.IsSet Then Post(AddressOf Form1.Close)
-        If Not ended.Wait(20000) Then Throw New TimeoutException("the program did not end")
+        If Not WaitForEnd() Then Throw New TimeoutException("the program did not end")
     End Sub
 End Class
