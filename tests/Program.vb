@@ -86,6 +86,16 @@ Public Class Program
         target.GetType().GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(target, New Object() {e})
     End Sub
 
+    ''' <summary>Waits for a message box, answers it, and returns its text.</summary>
+    Public Function AnswerMessage(ByVal answer As DialogResult) As String
+        Dim message = WaitForForm(Of Form)(Function(f) f.GetType().Name = "MessageBoxForm" AndAlso f.DialogResult = DialogResult.None)
+        Return Ui(Function()
+                      Dim text = CStr(message.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(message))
+                      message.DialogResult = answer
+                      Return text
+                  End Function)
+    End Function
+
     ''' <summary>
     ''' Answers the open save dialog with a path and the 1-based index of a filter, or cancels it
     ''' when path is Nothing.

@@ -39,8 +39,7 @@ Public Class RegionTests
         Program.Settings.default_mode = 2
         Using app As New Program()
             Dim selection = DragOverTheScreen(app, New Point(10, 10), New Point(11, 40))
-            Dim message = app.WaitForForm(Of Form)(Function(f) f.GetType().Name = "MessageBoxForm")
-            app.Ui(Sub() message.Close())
+            Assert.Equal("指定する範囲はX,Y共に3px以上にしてください", app.AnswerMessage(DialogResult.OK))
             app.Wait(300)
             app.Ui(Sub()
                        Assert.True(selection.Visible)
