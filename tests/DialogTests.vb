@@ -53,4 +53,31 @@ Public Class DialogTests
                    End Sub)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub DonationDialogTakesTheSkinAndCloses()
+        Using app As New Program()
+            ToolStripManager.Renderer = New ToolStripSystemRenderer()
+            Program.Settings.use_skin = "モノクロ"
+            Try
+                app.Post(Sub() Global.mss1.My.MyProject.Forms.Form2.ShowDialog())
+                Dim donation = app.WaitForForm(Of Global.mss1.Form2)()
+                Assert.IsType(Of Global.mss1.ColorTables.Monochro)(Assert.IsType(Of ToolStripProfessionalRenderer)(ToolStripManager.Renderer).ColorTable)
+                app.Ui(Sub() donation.Button2.PerformClick())
+                app.Wait(300)
+                Assert.False(app.Ui(Function() donation.Visible))
+            Finally
+                Program.Settings.use_skin = "[標準]"
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub OnlineHelpHandsTheHelpPageToTheSystem()
+        ' Debian's Mono 6.8 can't open a URL, so handing the page over fails with its error.
+        Using app As New Program()
+            Dim thrown = Assert.ThrowsAny(Of Exception)(Sub() app.Ui(Sub() app.Form1.オンラインヘルプHToolStripMenuItem.PerformClick()))
+            Assert.IsType(Of ComponentModel.Win32Exception)(If(thrown.InnerException, thrown))
+        End Using
+    End Sub
 End Class
