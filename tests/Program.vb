@@ -10,18 +10,17 @@ Public Class Program
     Implements IDisposable
 
     Private Shared ReadOnly requests As New System.Collections.Concurrent.BlockingCollection(Of Action)
-    Private Shared uiThread As Thread
     Private ReadOnly shown As New ManualResetEventSlim
     Private ReadOnly ended As New ManualResetEventSlim
     Public ReadOnly Form1 As Global.mss1.Form1
 
     Shared Sub New()
         Dim queue = requests
-        uiThread = New Thread(Sub()
-                                  For Each request In queue.GetConsumingEnumerable()
-                                      request()
-                                  Next
-                              End Sub)
+        Dim uiThread = New Thread(Sub()
+                                      For Each request In queue.GetConsumingEnumerable()
+                                          request()
+                                      Next
+                                  End Sub)
         uiThread.IsBackground = True
         uiThread.SetApartmentState(ApartmentState.STA)
         uiThread.Start()
@@ -96,17 +95,10 @@ Public Class Program
                   End Function)
     End Function
 
-    ''' <summary>
-    ''' Answers the open save dialog with a path and the 1-based index of a filter, or cancels it
-    ''' when path is Nothing.
-    ''' </summary>
-    Public Sub AnswerSaveDialog(ByVal path As String, Optional ByVal filterIndex As Integer = 1)
+    ''' <summary>Answers the open save dialog with a path and the 1-based index of a filter.</summary>
+    Public Sub AnswerSaveDialog(ByVal path As String, ByVal filterIndex As Integer)
         Dim dialog = WaitForForm(Of Form)(Function(f) TypeOf f.AcceptButton Is Button AndAlso f.Controls.OfType(Of ComboBox)().Any())
         Ui(Sub()
-               If path Is Nothing Then
-                   CType(dialog.CancelButton, Button).PerformClick()
-                   Return
-               End If
                Dim combos = dialog.Controls.OfType(Of ComboBox)().Where(Function(c) c.GetType() Is GetType(ComboBox))
                combos.First(Function(c) c.Items.Count = 4).SelectedIndex = filterIndex - 1
                combos.First(Function(c) c.Items.Count <> 4).Text = path
