@@ -471,6 +471,7 @@ Partial Class Form1
         Me.Controls.Add(Me.ToolStripContainer1)
         Me.Controls.Add(Me.MenuStrip1)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.KeyPreview = True
         Me.MinimumSize = New System.Drawing.Size(249, 337)
         Me.Name = "Form1"
         Me.Text = "Ma Screen Shoter"

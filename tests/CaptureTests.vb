@@ -33,7 +33,8 @@ Public Class CaptureTests
             app.Wait(1300)
             app.Ui(Sub()
                        Assert.NotEqual(app.Form1.def_title, app.Form1.Text)
-                       Program.Raise(app.Form1, "OnKeyDown", New KeyEventArgs(Keys.Escape))
+                       ' Keys arrive as a WM_KEYDOWN at the control that holds the focus.
+                       Program.Raise(app.Form1.ActiveControl, "WndProc", Message.Create(app.Form1.ActiveControl.Handle, &H100, New IntPtr(Keys.Escape), IntPtr.Zero))
                        Assert.False(app.Form1.Timer1.Enabled)
                        Assert.Equal(Program.Settings.セルフタイマー秒数, Program.Settings.i)
                        Assert.Equal(app.Form1.def_title, app.Form1.Text)

@@ -80,8 +80,8 @@ Public Class Program
         Throw New TimeoutException(GetType(T).Name & " did not open")
     End Function
 
-    ''' <summary>Raises a control's or component's event through its non-public On method, as input to it does.</summary>
-    Public Shared Sub Raise(ByVal target As Object, ByVal method As String, ByVal e As EventArgs)
+    ''' <summary>Raises a control's or component's event through its non-public On method, or hands a control a window message through its WndProc, as input to it does.</summary>
+    Public Shared Sub Raise(ByVal target As Object, ByVal method As String, ByVal e As Object)
         target.GetType().GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(target, New Object() {e})
     End Sub
 
