@@ -5,19 +5,11 @@ Public Class ModeTests
         Using app As New Program()
             app.Ui(Sub()
                        app.Form1.矩形範囲モードToolStripMenuItem.PerformClick()
-                       Assert.Equal(2, app.Form1.all_or_choice)
-                       Assert.True(app.Form1.矩形範囲モードToolStripMenuItem.Checked)
-                       Assert.False(app.Form1.画面全体モードToolStripMenuItem.Checked)
-                       Assert.Equal("モード: 矩形範囲", app.Form1.ToolStripLabel1.Text)
-                       Assert.Equal("モード: 矩形範囲", app.Form1.Context_modeLabel.Text)
+                       AssertShowsMode(app.Form1, 2, "矩形範囲")
                        Assert.Equal(2, Program.Settings.default_mode)
 
                        app.Form1.画面全体モードToolStripMenuItem.PerformClick()
-                       Assert.Equal(1, app.Form1.all_or_choice)
-                       Assert.True(app.Form1.画面全体モードToolStripMenuItem.Checked)
-                       Assert.False(app.Form1.矩形範囲モードToolStripMenuItem.Checked)
-                       Assert.Equal("モード: 画面全体", app.Form1.ToolStripLabel1.Text)
-                       Assert.Equal("モード: 画面全体", app.Form1.Context_modeLabel.Text)
+                       AssertShowsMode(app.Form1, 1, "画面全体")
                        Assert.Equal(1, Program.Settings.default_mode)
                    End Sub)
         End Using
@@ -40,5 +32,14 @@ Public Class ModeTests
         Finally
             Program.Settings.use_skin = "[標準]"
         End Try
+    End Sub
+
+    ''' <summary>Checks that the form is in the given mode and that its menu check marks and both mode labels show it.</summary>
+    Friend Shared Sub AssertShowsMode(ByVal form As Global.mss1.Form1, ByVal mode As Integer, ByVal name As String)
+        Assert.Equal(mode, form.all_or_choice)
+        Assert.Equal(mode = 1, form.画面全体モードToolStripMenuItem.Checked)
+        Assert.Equal(mode = 2, form.矩形範囲モードToolStripMenuItem.Checked)
+        Assert.Equal("モード: " & name, form.ToolStripLabel1.Text)
+        Assert.Equal("モード: " & name, form.Context_modeLabel.Text)
     End Sub
 End Class

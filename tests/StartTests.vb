@@ -3,13 +3,7 @@ Public Class StartTests
     Public Sub StartsInTheSavedMode()
         Program.Settings.default_mode = 2
         Using app As New Program()
-            app.Ui(Sub()
-                       Assert.Equal(2, app.Form1.all_or_choice)
-                       Assert.True(app.Form1.矩形範囲モードToolStripMenuItem.Checked)
-                       Assert.False(app.Form1.画面全体モードToolStripMenuItem.Checked)
-                       Assert.Equal("モード: 矩形範囲", app.Form1.ToolStripLabel1.Text)
-                       Assert.Equal("モード: 矩形範囲", app.Form1.Context_modeLabel.Text)
-                   End Sub)
+            app.Ui(Sub() ModeTests.AssertShowsMode(app.Form1, 2, "矩形範囲"))
         End Using
     End Sub
 
