@@ -12,6 +12,7 @@ Public Class Program
     Private Shared ReadOnly requests As New System.Collections.Concurrent.BlockingCollection(Of Action)
     Private ReadOnly shown As New ManualResetEventSlim
     Private ReadOnly ended As New ManualResetEventSlim
+    Private ReadOnly posted As New List(Of IAsyncResult)
     Public ReadOnly Form1 As Global.mss1.Form1
 
     Shared Sub New()
@@ -57,7 +58,7 @@ Public Class Program
 
     ''' <summary>Queues the action on the program's thread, for one that opens a modal window.</summary>
     Public Sub Post(ByVal action As Action)
-        Form1.BeginInvoke(action)
+        posted.Add(Form1.BeginInvoke(action))
     End Sub
 
     Public Function Ui(Of T)(ByVal func As Func(Of T)) As T
@@ -112,6 +113,12 @@ Public Class Program
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        ' A modal window's loop can run on after the window has closed, and a close of Form1 run
+        ' inside it does not end the program; so the close waits until each posted action, and the
+        ' modal window it opened, has returned.
+        For Each result In posted
+            result.AsyncWaitHandle.WaitOne(20000)
+        Next
         If Not ended.IsSet Then Post(AddressOf Form1.Close)
         If Not WaitForEnd() Then Throw New TimeoutException("the program did not end")
     End Sub
