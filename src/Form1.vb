@@ -250,12 +250,17 @@ Screen.PrimaryScreen.Bounds.Height)
     Private Sub 最新版のチェック_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 最新版のチェックNToolStripMenuItem.Click
         If NetworkInterface.GetIsNetworkAvailable() Then
             'データのダウンロード
-            Dim webSiteDB = New WebClient()
-            Dim stream = webSiteDB.OpenRead("http://software.example/version.txt")
-            Dim sr = New StreamReader(stream, System.Text.Encoding.GetEncoding("euc-jp"))
-            Dim version = sr.ReadToEnd
-            sr.Close()
-            stream.Close()
+            ' A server that can't be reached or answers with an error status leaves version empty.
+            Dim version As String = ""
+            Try
+                Dim webSiteDB = New WebClient()
+                Dim stream = webSiteDB.OpenRead("http://software.example/version.txt")
+                Dim sr = New StreamReader(stream, System.Text.Encoding.GetEncoding("euc-jp"))
+                version = sr.ReadToEnd
+                sr.Close()
+                stream.Close()
+            Catch ex As WebException
+            End Try
             Dim versionDB As String = version
 
             'データの比較
@@ -271,9 +276,9 @@ Screen.PrimaryScreen.Bounds.Height)
             Console.WriteLine("CliantVersion:{0}", versionCal.ToString)
             Console.WriteLine("ServerResponse:{0}", version.ToString)
             ' The server text is converted to a number here, so the file must hold only the packed
-            ' number in the same form, e.g. 1234. Text that is not a number fails the conversion.
-            ' The last branch runs when the server number is lower than the local one.
-            If version > versionCal Then
+            ' number in the same form, e.g. 1234. The last branch runs when the server number is
+            ' lower than the local one, or when the reply is empty or not a number.
+            If IsNumeric(version) AndAlso version > versionCal Then
                 MessageBox.Show("最新版「ver," & version & "」があります", "通知", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Dim result As DialogResult = MessageBox.Show("ダウンロードサイトを開きますか？", _
                                                               "確認", _
@@ -283,7 +288,7 @@ Screen.PrimaryScreen.Bounds.Height)
                 If result = Windows.Forms.DialogResult.Yes Then
                     System.Diagnostics.Process.Start("http://software.example/download/index.html")
                 End If
-            ElseIf version = versionCal Then
+            ElseIf IsNumeric(version) AndAlso version = versionCal Then
                 'バージョンが一致
                 MsgBox("最新版です")
             Else

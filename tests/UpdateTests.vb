@@ -23,6 +23,15 @@ Public Class UpdateTests
                     IO.File.WriteAllText(IO.Path.Combine(folder, "version.txt"), CStr(packed - 1))
                     app.Post(AddressOf app.Form1.最新版のチェックNToolStripMenuItem.PerformClick)
                     Assert.StartsWith("エラーが発生しました。", app.AnswerMessage(DialogResult.OK))
+
+                    ' A reply that is not a bare number, and a missing file (an error status).
+                    IO.File.WriteAllText(IO.Path.Combine(folder, "version.txt"), "ver," & (packed + 1))
+                    app.Post(AddressOf app.Form1.最新版のチェックNToolStripMenuItem.PerformClick)
+                    Assert.StartsWith("エラーが発生しました。", app.AnswerMessage(DialogResult.OK))
+
+                    IO.File.Delete(IO.Path.Combine(folder, "version.txt"))
+                    app.Post(AddressOf app.Form1.最新版のチェックNToolStripMenuItem.PerformClick)
+                    Assert.StartsWith("エラーが発生しました。", app.AnswerMessage(DialogResult.OK))
                 End Using
             Finally
                 site.Kill()
