@@ -44,6 +44,7 @@ Public Class choice_window
             ' Enter crops with these temp values, which follow the pointer.
             grp.DrawRectangle(pen, temp_sx, temp_sy, temp_x, temp_y)
             grp.Dispose()
+            pen.Dispose()
         End If
     End Sub
 
