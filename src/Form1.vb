@@ -51,7 +51,7 @@ Screen.PrimaryScreen.Bounds.Height)
 
         If sfdl.ShowDialog() = Windows.Forms.DialogResult.OK Then
             'ファイルストリームの作成
-            Dim fs As FileStream = CType(sfdl.OpenFile(), FileStream)
+            Dim fs As Stream = sfdl.OpenFile()
             ' FilterIndex is 1-based and follows the Filter order, so changing that list means
             ' changing these cases. Any other index writes nothing into the opened file.
             Select Case sfdl.FilterIndex
@@ -261,20 +261,15 @@ Screen.PrimaryScreen.Bounds.Height)
                 stream.Close()
             Catch ex As WebException
             End Try
-            Dim versionDB As String = version
 
             'データの比較
-            Dim chakusyu As FileVersionInfo
-            chakusyu = FileVersionInfo.GetVersionInfo(System.Reflection.Assembly.GetExecutingAssembly.Location)
-            Console.WriteLine("SoftwareVersion:{0}.{1}.{2}.{3}", chakusyu.FileMajorPart, chakusyu.FileMinorPart, chakusyu.FileBuildPart, chakusyu.FilePrivatePart)
-            Dim versionCalA As Integer = chakusyu.FileMajorPart * 1000
-            Dim versionCalB As Integer = chakusyu.FileMinorPart * 100
-            Dim versionCalC As Integer = chakusyu.FileBuildPart * 10
-            Dim versionCalD As Integer = chakusyu.FilePrivatePart
-            Dim versionCal As Integer = versionCalA + versionCalB + versionCalC + versionCalD
+            Dim versionInfo As FileVersionInfo
+            versionInfo = FileVersionInfo.GetVersionInfo(System.Reflection.Assembly.GetExecutingAssembly.Location)
+            Console.WriteLine("SoftwareVersion:{0}.{1}.{2}.{3}", versionInfo.FileMajorPart, versionInfo.FileMinorPart, versionInfo.FileBuildPart, versionInfo.FilePrivatePart)
+            Dim versionCal As Integer = versionInfo.FileMajorPart * 1000 + versionInfo.FileMinorPart * 100 + versionInfo.FileBuildPart * 10 + versionInfo.FilePrivatePart
             Console.WriteLine("-----")
             Console.WriteLine("CliantVersion:{0}", versionCal.ToString)
-            Console.WriteLine("ServerResponse:{0}", version.ToString)
+            Console.WriteLine("ServerResponse:{0}", version)
             ' The server text is converted to a number here, so the file must hold only the packed
             ' number in the same form, e.g. 1234. The last branch runs when the server number is
             ' lower than the local one, or when the reply is empty or not a number.
