@@ -1,12 +1,10 @@
 Public Class choice_window
     '撮影範囲決定に使う変数
-    Private shot_step As Integer = 1
     Private sPos As MouseEventArgs, ePos As MouseEventArgs
-    Private TempImage As Bitmap
     Private temp_sx As Integer = 0
     Private temp_sy As Integer = 0
-    Private temp_x As Integer = 0
-    Private temp_y As Integer = 0
+    Private temp_width As Integer = 0
+    Private temp_height As Integer = 0
 
     Private Sub choice_window_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         PictureBox1.Image = Form1.bmp
@@ -18,7 +16,7 @@ Public Class choice_window
         If e.Button = Windows.Forms.MouseButtons.Left Then
             ePos = e
             Dim grp As Drawing.Graphics = Me.PictureBox1.CreateGraphics()
-            Dim pen As New Drawing.Pen(My.Settings.矩形線_color, CType(My.Settings.矩形線_pixel, Single))
+            Dim pen As New Drawing.Pen(My.Settings.矩形線_color, My.Settings.矩形線_pixel)
             pen.DashStyle = System.Drawing.Drawing2D.DashStyle.Dash
             ' Drawing made through CreateGraphics does not persist, so refreshing repaints the
             ' frozen capture and erases the previous rectangle.
@@ -27,22 +25,22 @@ Public Class choice_window
             ' (40,80) gives origin (40,50) and size 60x30.
             If (ePos.X - sPos.X) < 0 Then
                 temp_sx = ePos.X
-                temp_x = sPos.X - ePos.X
+                temp_width = sPos.X - ePos.X
             Else
                 temp_sx = sPos.X
-                temp_x = ePos.X - sPos.X
+                temp_width = ePos.X - sPos.X
             End If
 
             If (ePos.Y - sPos.Y) < 0 Then
                 temp_sy = ePos.Y
-                temp_y = sPos.Y - ePos.Y
+                temp_height = sPos.Y - ePos.Y
             Else
                 temp_sy = sPos.Y
-                temp_y = ePos.Y - sPos.Y
+                temp_height = ePos.Y - sPos.Y
             End If
 
             ' Enter crops with these temp values, which follow the pointer.
-            grp.DrawRectangle(pen, temp_sx, temp_sy, temp_x, temp_y)
+            grp.DrawRectangle(pen, temp_sx, temp_sy, temp_width, temp_height)
             grp.Dispose()
             pen.Dispose()
         End If
@@ -64,14 +62,13 @@ Public Class choice_window
             ' Pressing Enter before any drag leaves sPos as Nothing, which shows the message
             ' instead.
             If sPos IsNot Nothing AndAlso ePos IsNot Nothing AndAlso (Math.Abs(ePos.X - sPos.X) >= 3 And Math.Abs(ePos.Y - sPos.Y) >= 3) Then '範囲が±3未満に狭かったら、取り消し
-                TempImage = CType(PictureBox1.Image, Bitmap)
-                Dim tempBmp As New Bitmap(temp_x, temp_y)
+                Dim tempBmp As New Bitmap(temp_width, temp_height)
                 Dim g As Graphics = Graphics.FromImage(tempBmp)
-                Dim rect_base As New Rectangle(temp_sx, temp_sy, temp_x, temp_y)
+                Dim rect_base As New Rectangle(temp_sx, temp_sy, temp_width, temp_height)
                 Dim rect_temp As New Rectangle(0, 0, rect_base.Width, rect_base.Height)
                 ' SizeMode stays Normal, so the image is drawn unscaled at the top left and
                 ' box coordinates equal image pixels. This copies the area 1:1.
-                g.DrawImage(TempImage, rect_temp, rect_base, Drawing.GraphicsUnit.Pixel) '切り取り
+                g.DrawImage(PictureBox1.Image, rect_temp, rect_base, Drawing.GraphicsUnit.Pixel) '切り取り
                 g.Dispose()
                 PictureBox1.Image = tempBmp
                 ' Hidden first so the topmost full-screen window does not cover the save
@@ -108,7 +105,7 @@ Public Class choice_window
                 Me.Close()
                 Me.Dispose()
             Else
-                MessageBox.Show(("指定する範囲はX,Y共に3px以上にしてください"))
+                MessageBox.Show("指定する範囲はX,Y共に3px以上にしてください")
             End If
         ElseIf e.KeyCode = Keys.Escape Then
             Form1.撮影開始Item.Enabled = True
