@@ -14,8 +14,7 @@ Public Class Form2
         Me.Close()
     End Sub
     Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-        Dim skind As String = My.Settings.use_skin
-        Select Case skind
+        Select Case My.Settings.use_skin
             ' The default skin value deliberately changes nothing and keeps the current renderer.
             Case "[標準]"
             Case "モノクロ"

@@ -1,6 +1,3 @@
-Imports System.Drawing
-Imports System.Windows.Forms
-
 Namespace ColorTables
     ''' <summary>
     ''' Monochrome palette for ToolStripProfessionalRenderer. Most Begin/Middle/End triples share
